@@ -1,0 +1,35 @@
+Imports System.IO
+Public Class frmpop1
+
+    Private Sub cmdbrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdbrowse.Click
+        ' Browse to a folder to copy the a file to 
+        diafolder1.ShowDialog()
+        Label4.Text = diafolder1.SelectedPath
+    End Sub
+
+    Private Sub cmdcopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcopy.Click
+        ' Copy the file selected to the selected path
+        Dim intTemp As Integer
+        Dim strTemp, stremp, strPath, streFilename, strcopy, strDirectory As String
+        Dim strfilename = Label2.Text
+        strDirectory = Path.GetDirectoryName(strfilename)
+        strTemp = Path.GetExtension(strfilename)
+        intTemp = InStrRev(strfilename, "\")
+        stremp = Mid(strfilename, intTemp + 1)
+        intTemp = InStr(stremp, ".")
+        stremp = Mid(stremp, 1, intTemp - 1)
+        stremp = Path.GetFileNameWithoutExtension(strfilename)
+        strcopy = Label2.Text
+        ' The copy keeps only the file name, without its extension; e.g. C:\drv\net.inf copied to
+        ' D:\bak gives D:\bak\net.
+        strPath = Label4.Text & "\" & stremp
+        ' True overwrites any file already at that path.
+        System.IO.File.Copy(strcopy, strPath, True)
+        MsgBox("Backup Completed")
+    End Sub
+
+    Private Sub cmdclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdclose.Click
+        ' Hide keeps the form alive, so its labels keep their values.
+        Me.Hide()
+    End Sub
+End Class
