@@ -459,7 +459,7 @@ l1:
 
     End Sub
 
-    Private Sub ToolReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolReports.Click
+    Private Sub ToolReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolReports.Click, ReportsToolStripMenuItem1.Click
 
         frmreportlist.MdiParent = Me
         frmreportlist.Show()

@@ -19,7 +19,28 @@ Public Class frmreportlist
     Private Sub cmdview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdview.Click
         'Access connection to pc inventory database
         'Run the selected report
-        If ListBox1.Text = "List by Domain" Then
+        If ListBox1.Text = "List by Name" Then
+            'Run rptbyname.rpt
+            ' List all the pcs sorted by name
+            frmmain.statuslabel1.Text = "Creating your report"
+            Dim MyDataAdapter As OleDbDataAdapter
+            Dim Sqlselect As String
+            Dim MyDataSet As New DataSet
+            Dim MyReport As ReportDocument
+            DbConnection4.ConnectionString = "PROVIDER=Microsoft.jet.OLEDB.4.0;DATA SOURCE =" & frmmain.txtpath.Text
+            DbConnection4.Open()
+            Sqlselect = "SELECT * FROM pcinventory ORDER By [pcname]"
+            MyDataAdapter = New OleDbDataAdapter(Sqlselect, DbConnection4)
+            MyDataAdapter.Fill(MyDataSet, "pcinventory")
+            DbConnection4.Close()
+            MyReport = New ReportDocument
+            MyReport.Load(Application.StartupPath & "\rptbyname.rpt")
+            MyReport.SetDataSource(MyDataSet.Tables(0))
+            frmreports.Viewer1.ShowRefreshButton = False
+            frmreports.Viewer1.ReportSource = MyReport
+            frmmain.statuslabel1.Text = ""
+            frmreports.Show()
+        ElseIf ListBox1.Text = "List by Domain" Then
             'Run rptdomain.rpt
             ' List all the pcs sorted by domain
             frmmain.statuslabel1.Text = "Creating your report"

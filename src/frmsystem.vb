@@ -1,0 +1,2 @@
+Public Class frmsystem
+End Class

@@ -1,0 +1,47 @@
+Imports System.Threading
+
+''' <summary>
+''' Runs test steps on one thread with a Windows Forms message loop, as the program runs its forms,
+''' and closes each message box that a step opens, keeping its text in Messages.
+''' </summary>
+Public Module Gui
+    Public ReadOnly Messages As New List(Of String)
+    Private invoker As Form
+
+    Public Sub Run(ByVal steps As Action)
+        If invoker Is Nothing Then
+            Dim started As New ManualResetEvent(False)
+            Dim ui As New Thread(Sub()
+                                     invoker = New Form()
+                                     Dim handle As IntPtr = invoker.Handle
+                                     Dim closer As New Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+                                     AddHandler closer.Tick, AddressOf CloseMessageBoxes
+                                     started.Set()
+                                     Application.Run()
+                                 End Sub)
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() invoker.Invoke(New Action(AddressOf Application.ExitThread))
+            ui.SetApartmentState(ApartmentState.STA)
+            ui.IsBackground = True
+            ui.Start()
+            started.WaitOne()
+        End If
+        Dim failure As Exception = Nothing
+        invoker.Invoke(Sub()
+                           Try
+                               steps()
+                           Catch ex As Exception
+                               failure = ex
+                           End Try
+                       End Sub)
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    Private Sub CloseMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If box.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                box.Close()
+            End If
+        Next
+    End Sub
+End Module
