@@ -3,10 +3,6 @@ Public Class frmkey
 
     Private Sub cmdkey_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdkey.Click
 
-        My.Computer.Registry.CurrentUser.CreateSubKey("Software\draletix")
-        ' This is written before the check, so an incorrect key is stored too.
-        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\draletix", "serialkey", txtkey.Text)
-
         If txtkey.Text = "V100507BDZ" Then
             MsgBox("Thank you for registering")
             Me.Hide()
@@ -17,6 +13,9 @@ Public Class frmkey
             ' replacement key.
             Me.Close()
         End If
+        ' Written after the check, so an incorrect key leaves the trial key in the registry.
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\draletix")
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\draletix", "serialkey", txtkey.Text)
 
         Dim sSql As String
         ' There is no WHERE clause, so every settings row gets the same keys.

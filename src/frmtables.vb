@@ -30,6 +30,7 @@ Public Class frmtables
         Try
             Me.Validate()
             TablesDataGridView.EndEdit()
+            BindingContext(table).EndCurrentEdit()
             Dim n As Integer = adapter.Update(table)
             MsgBox(n & " rows saved")
         Catch ex As Exception

@@ -14,8 +14,7 @@ Public Module Gui
             Dim ui As New Thread(Sub()
                                      invoker = New Form()
                                      Dim handle As IntPtr = invoker.Handle
-                                     Dim closer As New Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
-                                     AddHandler closer.Tick, AddressOf CloseMessageBoxes
+                                     AddHandler Application.ThreadException, AddressOf ReportLoopException
                                      started.Set()
                                      Application.Run()
                                  End Sub)
@@ -24,6 +23,15 @@ Public Module Gui
             ui.IsBackground = True
             ui.Start()
             started.WaitOne()
+            ' Posted, not timed: Mono runs timers only when no other message waits.
+            Dim closer As New Thread(Sub()
+                                         Do
+                                             Thread.Sleep(50)
+                                             invoker.BeginInvoke(New Action(AddressOf CloseMessageBoxes))
+                                         Loop
+                                     End Sub)
+            closer.IsBackground = True
+            closer.Start()
         End If
         Dim failure As Exception = Nothing
         invoker.Invoke(Sub()
@@ -36,7 +44,16 @@ Public Module Gui
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    Private Sub CloseMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
+    ' An exception that the message loop raises is written out (the first few only) instead of
+    ' opening Windows Forms' modal exception dialog.
+    Private loopExceptions As Integer
+
+    Private Sub ReportLoopException(ByVal sender As Object, ByVal e As ThreadExceptionEventArgs)
+        loopExceptions += 1
+        If loopExceptions <= 5 Then Console.WriteLine(e.Exception)
+    End Sub
+
+    Private Sub CloseMessageBoxes()
         For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If box.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))

@@ -1,13 +1,56 @@
-
+Imports System.IO
 
 Public Class StartTests
+    Public Const TwoPcs As String = "INSERT INTO pcinventory (ID, pcname, pcdomain, pcsitename, pcmemory, pcserial, pcManufacturer, pcmake) VALUES " &
+        "('S1', 'LAB01', 'SALES', 'North', '4GB', 'S1', 'Dell', 'Optiplex'), ('S2', 'OFFICE02', 'ADMIN', 'South', '8GB', 'S2', 'HP', 'Elite')"
+
     <Fact>
     Public Sub MainWindowLoadReadsSettingsAndCountsPcs()
         Gui.Run(Sub()
-                    Dim main As frmmain = draletix.My.MyProject.Forms.frmmain
-                    Console.WriteLine(Application.StartupPath)
-                    main.Show()
-                    Assert.Contains("Version", main.Text)
+                    Dim main As frmmain = App.Start(True, TwoPcs)
+                    Assert.Equal("Tecno Inventory  Version 1.0.0.0", main.Text)
+                    Assert.Equal(App.Database, main.txtpath.Text)
+                    Assert.Equal("3trial5", main.txtkey.Text)
+                    Assert.Equal("FREE", main.txtaudit.Text)
+                    Assert.Equal("2", main.txtcount.Text)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FirstStartAsksForTheDatabaseAndSaveLocatesIt()
+        Gui.Run(Sub()
+                    Dim main As frmmain = App.Start(False)
+                    Assert.Equal("", main.txtpath.Text)
+                    Dim path As frmdatapath = Forms.frmdatapath
+                    Assert.True(path.Visible)
+                    Assert.Equal("You must first set the database path", path.Text)
+                    path.txtdatapath.Text = App.Database
+                    path.Button2.PerformClick()
+                    Assert.Equal(App.Database, File.ReadAllLines(App.Ini)(0))
+                    Assert.Equal(App.Database, main.txtpath.Text)
+                    Assert.Contains("Datapath is now saved", Messages)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsProductAndVersion()
+        Gui.Run(Sub()
+                    App.Start(True).AboutToolStripMenuItem.PerformClick()
+                    Dim about As AboutBox1 = Forms.AboutBox1
+                    Assert.True(about.Visible)
+                    Assert.Equal("Tecno Inventory", about.LabelProductName.Text)
+                    Assert.Equal("Version 1.0.0.0", about.LabelVersion.Text)
+                    about.OKButton.PerformClick()
+                    Assert.True(about.IsDisposed)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HelpLooksForTheHelpFileBesideTheProgram()
+        Gui.Run(Sub()
+                    Dim main As frmmain = App.Start(True)
+                    main.ToolHelp.PerformClick()
+                    Assert.Equal(Windows.Forms.Application.StartupPath & "\draletixhelp.chm", main.Help1.HelpNamespace)
                 End Sub)
     End Sub
 End Class
