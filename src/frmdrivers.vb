@@ -28,8 +28,8 @@ Public Class frmdrivers
         Dbconnect2.Close()
         ' Assigning DataSource changes the combo text, which raises datacombo1_TextChanged and in
         ' turn reloads datacombo2 and the grid, so pcbox must already be checked before this line.
-        datacombo1.DataSource = dsn.Tables("pcinventory")
         datacombo1.DisplayMember = "pcmanufacturer"
+        datacombo1.DataSource = dsn.Tables("pcinventory")
     End Sub
 
     Private Sub datacombo1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles datacombo1.TextChanged
@@ -49,8 +49,8 @@ Public Class frmdrivers
             adc.SelectCommand.Parameters.AddWithValue("@pcmanufacturer", Me.datacombo1.Text)
             adc.Fill(dsn, "pcinventory")
             makeconnection.Close()
-            datacombo2.DataSource = dsn.Tables("pcinventory")
             datacombo2.DisplayMember = "pcmake"
+            datacombo2.DataSource = dsn.Tables("pcinventory")
         ElseIf perbox.Checked Then
             makeconnection.Close()
             makeconnection.ConnectionString = "PROVIDER=Microsoft.jet.OLEDB.4.0;DATA SOURCE =" + frmmain.txtpath.Text
@@ -62,8 +62,8 @@ Public Class frmdrivers
             adb = New OleDbDataAdapter(sqq, dbconnect2)
             adb.Fill(dsnn, "Perlist")
             Dbconnect2.Close()
-            datacombo2.DataSource = dsnn.Tables("Perlist")
             datacombo2.DisplayMember = "permodel"
+            datacombo2.DataSource = dsnn.Tables("Perlist")
         End If
 
     End Sub
@@ -238,8 +238,8 @@ Public Class frmdrivers
         adc = New OleDbDataAdapter(sqb, dbconnect2)
         adc.Fill(dsn, "Perlist")
         Dbconnect2.Close()
-        datacombo1.DataSource = dsn.Tables("Perlist")
         datacombo1.DisplayMember = "permanu"
+        datacombo1.DataSource = dsn.Tables("Perlist")
     End Sub
 
     Private Sub pcbox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pcbox.Click
@@ -263,7 +263,7 @@ Public Class frmdrivers
         adc = New OleDbDataAdapter(sqb, dbconnect2)
         adc.Fill(dsn, "pcinventory")
         Dbconnect2.Close()
-        datacombo1.DataSource = dsn.Tables("pcinventory")
         datacombo1.DisplayMember = "pcmanufacturer"
+        datacombo1.DataSource = dsn.Tables("pcinventory")
     End Sub
 End Class

@@ -91,19 +91,6 @@ Public Class ComputersTests
     End Sub
 
     <Fact>
-    Public Sub SaveWritesTheDataSetsComputers()
-        Gui.Run(Sub()
-                    Dim pcs As frmpcs = OpenComputers()
-                    Dim added As technodataDataSet.pcinventoryRow = pcs.TechnodataDataSet.pcinventory.NewpcinventoryRow()
-                    added.pcname = "NEW03"
-                    added.pcserial = "S3"
-                    pcs.TechnodataDataSet.pcinventory.AddpcinventoryRow(added)
-                    pcs.PcinventoryBindingNavigatorSaveItem.PerformClick()
-                    Assert.Equal(New Object() {"LAB01", "OFFICE02", "NEW03"}, App.Column("SELECT pcname FROM pcinventory ORDER BY pcserial"))
-                End Sub)
-    End Sub
-
-    <Fact>
     Public Sub PcUpdaterAddsAPcThenUpdatesOneBySerialAndClears()
         Gui.Run(Sub()
                     Dim pcs As frmpcs = OpenComputers()

@@ -1,0 +1,215 @@
+Imports System.IO
+
+Public Class InventoryTests
+    Private Const Drivers As String = "INSERT INTO pcdrivers (drmodel, drhardware, drlocation) VALUES " &
+        "('Optiplex', 'Sound', '/drivers/optiplex-sound.inf'), ('Elite', 'Video', '/drivers/elite-video.inf'), ('LBP6030', 'Printer', '/drivers/lbp6030.inf')"
+    Private Const Printer As String = "INSERT INTO Perlist (permanu, permodel, perclass, perlocation, perserial) VALUES ('Canon', 'LBP6030', 'Printer', 'Office', 'P1')"
+
+    Private Shared Function Column(ByVal grid As DataGridView, ByVal name As String) As Object()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(name).Value).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub PeripheralsListSaveAndRowClick()
+        Gui.Run(Sub()
+                    App.Start(True, Printer).Toolperfs.PerformClick()
+                    Dim peripherals As frmperipherals = Forms.frmperipherals
+                    Assert.Equal(New Object() {"LBP6030"}, Column(peripherals.PerlistDataGridView, "DataGridViewTextBoxColumn3"))
+                    peripherals.cmdadd.PerformClick()
+                    peripherals.txtman.Text = "Epson"
+                    peripherals.txtmodel.Text = "V600"
+                    peripherals.txtclass.Text = "Scanner"
+                    peripherals.txtlocation.Text = "Lab"
+                    peripherals.txtserial.Text = "P2"
+                    peripherals.cmdsave.PerformClick()
+                    Assert.Equal(New Object() {"Epson", "V600", "Scanner", "Lab", "P2"}, App.Rows("SELECT permanu, permodel, perclass, perlocation, perserial FROM Perlist WHERE perserial = 'P2'").Rows(0).ItemArray)
+                    Assert.Equal(New Object() {"LBP6030", "V600"}, Column(peripherals.PerlistDataGridView, "DataGridViewTextBoxColumn3"))
+                    App.ClickRow(peripherals.PerlistDataGridView, 0)
+                    Assert.Equal(New String() {"Canon", "LBP6030", "Printer", "Office", "P1"}, New String() {peripherals.txtman.Text, peripherals.txtmodel.Text, peripherals.txtclass.Text, peripherals.txtlocation.Text, peripherals.txtserial.Text})
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DriversFollowManufacturerAndModelInPcAndPeripheralMode()
+        Gui.Run(Sub()
+                    App.Start(True, StartTests.TwoPcs, Printer, Drivers).ToolDrivers.PerformClick()
+                    Dim finder As frmdrivers = Forms.frmdrivers
+                    Assert.Equal("Optiplex", finder.datacombo2.Text)
+                    Assert.Equal(New Object() {"/drivers/optiplex-sound.inf"}, Column(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
+                    finder.datacombo1.Text = "HP"
+                    Assert.Equal("Elite", finder.datacombo2.Text)
+                    Assert.Equal(New Object() {"/drivers/elite-video.inf"}, Column(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
+                    App.Click(finder.perbox)
+                    Assert.False(finder.pcbox.Checked)
+                    Assert.Equal("LBP6030", finder.datacombo2.Text)
+                    Assert.Equal(New Object() {"/drivers/lbp6030.inf"}, Column(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddDriverListsItForTheChosenModel()
+        Gui.Run(Sub()
+                    App.Start(True, StartTests.TwoPcs).LocateDriversToolStripMenuItem.PerformClick()
+                    Dim finder As frmdrivers = Forms.frmdrivers
+                    finder.datacombo1.Text = "HP"
+                    finder.cmdaddnew.PerformClick()
+                    Assert.Equal("Elite", finder.txtmodel.Text)
+                    finder.Combohardware.Text = "Network Card"
+                    finder.txtlocation.Text = "/drivers/elite-nic.inf"
+                    finder.cmdadd.PerformClick()
+                    Assert.Contains("Driver Added to listings", Messages)
+                    Assert.Equal(New Object() {"Elite", "Network Card", "/drivers/elite-nic.inf"}, App.Rows("SELECT drmodel, drhardware, drlocation FROM pcdrivers").Rows(0).ItemArray)
+                    Assert.Equal(New Object() {"/drivers/elite-nic.inf"}, Column(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CopyDriverCopiesTheFileIntoTheChosenFolder()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
+        Directory.CreateDirectory(Path.Combine(folder, "to"))
+        Dim driver As String = Path.Combine(folder, "optiplex-sound.inf")
+        File.WriteAllText(driver, "[Version]")
+        Gui.Run(Sub()
+                    App.Start(True, StartTests.TwoPcs, "INSERT INTO pcdrivers (drmodel, drhardware, drlocation) VALUES ('Elite', 'Sound', '" & driver & "')").ToolDrivers.PerformClick()
+                    Dim finder As frmdrivers = Forms.frmdrivers
+                    finder.datacombo1.Text = "HP"
+                    finder.DataGridView1.CurrentCell = finder.DataGridView1.Rows(0).Cells("DataGridViewTextBoxColumn4")
+                    finder.CopyDriverToolStripMenuItem.PerformClick()
+                    Dim copier As frmpop1 = Forms.frmpop1
+                    Assert.Equal(driver, copier.Label2.Text)
+                    copier.Label4.Text = Path.Combine(folder, "to")
+                    copier.cmdcopy.PerformClick()
+                    Assert.Contains("Backup Completed", Messages)
+                End Sub)
+        Assert.Equal("[Version]", File.ReadAllText(Path.Combine(folder, "to", "optiplex-sound")))
+    End Sub
+
+    <Fact>
+    Public Sub KnowledgeBaseSavesListsAndFillsTopics()
+        Gui.Run(Sub()
+                    App.Start(True, "INSERT INTO knowledge (knowtitle) VALUES ('VPN setup')").KnowledgeBaseToolStripMenuItem.PerformClick()
+                    Dim knowledge As frmknowledge = Forms.frmknowledge
+                    knowledge.txttype.Text = "Install Notes"
+                    knowledge.txttitle.Text = "Printer drivers"
+                    knowledge.txtmemo.Text = "Use the vendor package"
+                    knowledge.cmdsave.PerformClick()
+                    Assert.Equal(New Object() {knowledge.txtdate.Text, "Install Notes", "Use the vendor package"}, App.Rows("SELECT knowdate, knowtype, knowdescription FROM knowledge WHERE knowtitle = 'Printer drivers'").Rows(0).ItemArray)
+                    Assert.Equal(New Object() {"Printer drivers", "VPN setup"}, Column(knowledge.KnowledgeDataGridView, "DataGridViewTextBoxColumn4"))
+                    knowledge.cmdadd.PerformClick()
+                    knowledge.txttype.Text = ""
+                    Assert.Equal("", knowledge.txttitle.Text & knowledge.txtmemo.Text)
+                    App.ClickRow(knowledge.KnowledgeDataGridView, 0)
+                    Assert.Equal(New String() {"Install Notes", "Printer drivers", "Use the vendor package"}, New String() {knowledge.txttype.Text, knowledge.txttitle.Text, knowledge.txtmemo.Text})
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub KnowledgePrintShowsTopicsStartingWithTheTitle()
+        Gui.Run(Sub()
+                    App.Start(True, "INSERT INTO knowledge (knowtitle) VALUES ('VPN setup'), ('VPN tokens'), ('Printers')").ToolStripButton1.PerformClick()
+                    Dim knowledge As frmknowledge = Forms.frmknowledge
+                    knowledge.txttitle.Text = "VPN"
+                    knowledge.cmdprint.PerformClick()
+                    Assert.Equal("rptknowledge.rpt", Forms.frmreports.Viewer1.ReportName.Text)
+                    Assert.Equal(2, CType(Forms.frmreports.Viewer1.Grid.DataSource, DataTable).Rows.Count)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub KnowledgeEmailSendsTheTopicThroughTheConfiguredSmtpServer()
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 2525)
+        listener.Start()
+        Dim received As New Text.StringBuilder
+        Dim server As New Threading.Thread(Sub()
+                                               Using client As Net.Sockets.TcpClient = listener.AcceptTcpClient()
+                                                   Dim reader As New StreamReader(client.GetStream())
+                                                   Dim writer As New StreamWriter(client.GetStream()) With {.AutoFlush = True, .NewLine = vbCrLf}
+                                                   writer.WriteLine("220 localhost")
+                                                   Dim line As String = reader.ReadLine()
+                                                   While line IsNot Nothing
+                                                       received.AppendLine(line)
+                                                       If line.StartsWith("DATA") Then
+                                                           writer.WriteLine("354 go on")
+                                                           Do
+                                                               line = reader.ReadLine()
+                                                               received.AppendLine(line)
+                                                           Loop Until line = "."
+                                                           writer.WriteLine("250 queued")
+                                                       ElseIf line.StartsWith("QUIT") Then
+                                                           writer.WriteLine("221 bye")
+                                                           Exit While
+                                                       Else
+                                                           writer.WriteLine("250 ok")
+                                                       End If
+                                                       line = reader.ReadLine()
+                                                   End While
+                                               End Using
+                                           End Sub)
+        server.Start()
+        Try
+            Gui.Run(Sub()
+                        App.Start(True).KnowledgeBaseToolStripMenuItem.PerformClick()
+                        Dim knowledge As frmknowledge = Forms.frmknowledge
+                        knowledge.txttitle.Text = "VPN setup"
+                        knowledge.txtmemo.Text = "Install the client"
+                        knowledge.cmdemail.Visible = True
+                        knowledge.cmdemail.PerformClick()
+                        Dim mail As frmsendmail = Forms.frmsendmail
+                        Assert.Equal("VPN setup", mail.txtsubject.Text)
+                        mail.cmdsend.PerformClick()
+                        Assert.Equal(1, Messages.Count)
+                        mail.txtto.Text = "help@example.com"
+                        mail.cmdsend.PerformClick()
+                        Assert.Equal("Message sent", Messages(1))
+                    End Sub)
+            Assert.True(server.Join(5000))
+            Assert.Contains("RCPT TO:<help@example.com>", received.ToString())
+            Assert.Contains("Subject: VPN setup", received.ToString())
+            Assert.Contains("Install the client", received.ToString())
+        Finally
+            listener.Stop()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub VendorsListSaveAndRowClick()
+        Gui.Run(Sub()
+                    App.Start(True, "INSERT INTO vendors (vename, vephone) VALUES ('Acme', '555-0100')").ToolVendors.PerformClick()
+                    Dim vendors As frmvendors = Forms.frmvendors
+                    vendors.cmdadd.PerformClick()
+                    vendors.txtname.Text = "Globex"
+                    vendors.txtcontact.Text = "Hank"
+                    vendors.txtproduct.Text = "Laptops"
+                    vendors.cmdsave.PerformClick()
+                    Assert.Equal(New Object() {"Hank", "Laptops"}, App.Rows("SELECT vecontact, veproduct FROM vendors WHERE vename = 'Globex'").Rows(0).ItemArray)
+                    Assert.Equal(New Object() {"Acme", "Globex"}, Column(vendors.VendorsDataGridView, "vename"))
+                    App.ClickRow(vendors.VendorsDataGridView, 0)
+                    Assert.Equal(New String() {"Acme", "555-0100", ""}, New String() {vendors.txtname.Text, vendors.txtphone.Text, vendors.txtproduct.Text})
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveButtonsWriteTheirDataSetTables()
+        Gui.Run(Sub()
+                    Dim main As frmmain = App.Start(True)
+                    main.Toolpc.PerformClick()
+                    Dim added As technodataDataSet.pcinventoryRow = Forms.frmpcs.TechnodataDataSet.pcinventory.NewpcinventoryRow()
+                    added.pcserial = "S3"
+                    Forms.frmpcs.TechnodataDataSet.pcinventory.AddpcinventoryRow(added)
+                    Forms.frmpcs.PcinventoryBindingNavigatorSaveItem.PerformClick()
+                    main.Toolperfs.PerformClick()
+                    Forms.frmperipherals.TechnodataDataSet.Perlist.AddPerlistRow("Canon", "MF4", "Printer", "Desk", "", "C1")
+                    Forms.frmperipherals.PerlistBindingNavigatorSaveItem.PerformClick()
+                    main.ToolDrivers.PerformClick()
+                    Forms.frmdrivers.TechnodataDataSet.pcdrivers.AddpcdriversRow("MF4", "Printer", "/drivers/mf4.inf")
+                    Forms.frmdrivers.PcdriversBindingNavigatorSaveItem.PerformClick()
+                    main.ToolStripButton1.PerformClick()
+                    Forms.frmknowledge.TechnodataDataSet.knowledge.AddknowledgeRow("1/2/2024", "Help Topics", "Toner", "Replace the toner")
+                    Forms.frmknowledge.KnowledgeBindingNavigatorSaveItem.PerformClick()
+                    Assert.Equal(New Object() {"S3"}, App.Column("SELECT pcserial FROM pcinventory"))
+                    Assert.Equal(New Object() {"C1"}, App.Column("SELECT perserial FROM Perlist"))
+                    Assert.Contains("/drivers/mf4.inf", App.Column("SELECT drlocation FROM pcdrivers"))
+                    Assert.Equal(New Object() {"Toner"}, App.Column("SELECT knowtitle FROM knowledge"))
+                End Sub)
+    End Sub
+End Class
