@@ -20,26 +20,8 @@ Public Class frmreportlist
         'Access connection to pc inventory database
         'Run the selected report
         If ListBox1.Text = "List by Name" Then
-            'Run rptbyname.rpt
-            ' List all the pcs sorted by name
-            frmmain.statuslabel1.Text = "Creating your report"
-            Dim MyDataAdapter As OleDbDataAdapter
-            Dim Sqlselect As String
-            Dim MyDataSet As New DataSet
-            Dim MyReport As ReportDocument
-            DbConnection4.ConnectionString = "PROVIDER=Microsoft.jet.OLEDB.4.0;DATA SOURCE =" & frmmain.txtpath.Text
-            DbConnection4.Open()
-            Sqlselect = "SELECT * FROM pcinventory ORDER By [pcname]"
-            MyDataAdapter = New OleDbDataAdapter(Sqlselect, DbConnection4)
-            MyDataAdapter.Fill(MyDataSet, "pcinventory")
-            DbConnection4.Close()
-            MyReport = New ReportDocument
-            MyReport.Load(Application.StartupPath & "\rptbyname.rpt")
-            MyReport.SetDataSource(MyDataSet.Tables(0))
-            frmreports.Viewer1.ShowRefreshButton = False
-            frmreports.Viewer1.ReportSource = MyReport
-            frmmain.statuslabel1.Text = ""
-            frmreports.Show()
+            ' The same report as Reports -> Group By Name: all the pcs sorted by name
+            frmmain.GroupByNameToolStripMenuItem.PerformClick()
         ElseIf ListBox1.Text = "List by Domain" Then
             'Run rptdomain.rpt
             ' List all the pcs sorted by domain
