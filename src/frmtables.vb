@@ -5,8 +5,9 @@ Public Class frmtables
     Private table As DataTable
 
     Private Sub frmtables_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The settings row holds the registration key and audit, which only Enter Registered Key sets.
         For Each t As DataTable In New technodataDataSet().Tables
-            cmbtables.Items.Add(t.TableName)
+            If t.TableName <> "settings" Then cmbtables.Items.Add(t.TableName)
         Next
     End Sub
 

@@ -65,6 +65,11 @@ Friend Module App
         End Using
     End Sub
 
+    ' The values of one column in the rows of a grid.
+    Public Function Cells(ByVal grid As DataGridView, ByVal column As String) As Object()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(column).Value).ToArray()
+    End Function
+
     ' Raises a control's Click or MouseClick event as a click of the user does.
     Public Sub Click(ByVal control As Control, Optional ByVal button As MouseButtons = MouseButtons.None)
         Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance

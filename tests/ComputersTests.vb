@@ -5,7 +5,7 @@ Public Class ComputersTests
     End Function
 
     Private Shared Function Names(ByVal pcs As frmpcs) As Object()
-        Return pcs.PcinventoryDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("DataGridViewTextBoxColumn2").Value).ToArray()
+        Return App.Cells(pcs.PcinventoryDataGridView, "DataGridViewTextBoxColumn2")
     End Function
 
     <Fact>

@@ -5,16 +5,12 @@ Public Class InventoryTests
         "('Optiplex', 'Sound', '/drivers/optiplex-sound.inf'), ('Elite', 'Video', '/drivers/elite-video.inf'), ('LBP6030', 'Printer', '/drivers/lbp6030.inf')"
     Private Const Printer As String = "INSERT INTO Perlist (permanu, permodel, perclass, perlocation, perserial) VALUES ('Canon', 'LBP6030', 'Printer', 'Office', 'P1')"
 
-    Private Shared Function Column(ByVal grid As DataGridView, ByVal name As String) As Object()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(name).Value).ToArray()
-    End Function
-
     <Fact>
     Public Sub PeripheralsListSaveAndRowClick()
         Gui.Run(Sub()
                     App.Start(True, Printer).Toolperfs.PerformClick()
                     Dim peripherals As frmperipherals = Forms.frmperipherals
-                    Assert.Equal(New Object() {"LBP6030"}, Column(peripherals.PerlistDataGridView, "DataGridViewTextBoxColumn3"))
+                    Assert.Equal(New Object() {"LBP6030"}, App.Cells(peripherals.PerlistDataGridView, "DataGridViewTextBoxColumn3"))
                     peripherals.cmdadd.PerformClick()
                     peripherals.txtman.Text = "Epson"
                     peripherals.txtmodel.Text = "V600"
@@ -23,7 +19,7 @@ Public Class InventoryTests
                     peripherals.txtserial.Text = "P2"
                     peripherals.cmdsave.PerformClick()
                     Assert.Equal(New Object() {"Epson", "V600", "Scanner", "Lab", "P2"}, App.Rows("SELECT permanu, permodel, perclass, perlocation, perserial FROM Perlist WHERE perserial = 'P2'").Rows(0).ItemArray)
-                    Assert.Equal(New Object() {"LBP6030", "V600"}, Column(peripherals.PerlistDataGridView, "DataGridViewTextBoxColumn3"))
+                    Assert.Equal(New Object() {"LBP6030", "V600"}, App.Cells(peripherals.PerlistDataGridView, "DataGridViewTextBoxColumn3"))
                     App.ClickRow(peripherals.PerlistDataGridView, 0)
                     Assert.Equal(New String() {"Canon", "LBP6030", "Printer", "Office", "P1"}, New String() {peripherals.txtman.Text, peripherals.txtmodel.Text, peripherals.txtclass.Text, peripherals.txtlocation.Text, peripherals.txtserial.Text})
                 End Sub)
@@ -35,14 +31,14 @@ Public Class InventoryTests
                     App.Start(True, StartTests.TwoPcs, Printer, Drivers).ToolDrivers.PerformClick()
                     Dim finder As frmdrivers = Forms.frmdrivers
                     Assert.Equal("Optiplex", finder.datacombo2.Text)
-                    Assert.Equal(New Object() {"/drivers/optiplex-sound.inf"}, Column(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
+                    Assert.Equal(New Object() {"/drivers/optiplex-sound.inf"}, App.Cells(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
                     finder.datacombo1.Text = "HP"
                     Assert.Equal("Elite", finder.datacombo2.Text)
-                    Assert.Equal(New Object() {"/drivers/elite-video.inf"}, Column(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
+                    Assert.Equal(New Object() {"/drivers/elite-video.inf"}, App.Cells(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
                     App.Click(finder.perbox)
                     Assert.False(finder.pcbox.Checked)
                     Assert.Equal("LBP6030", finder.datacombo2.Text)
-                    Assert.Equal(New Object() {"/drivers/lbp6030.inf"}, Column(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
+                    Assert.Equal(New Object() {"/drivers/lbp6030.inf"}, App.Cells(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
                 End Sub)
     End Sub
 
@@ -59,7 +55,7 @@ Public Class InventoryTests
                     finder.cmdadd.PerformClick()
                     Assert.Contains("Driver Added to listings", Messages)
                     Assert.Equal(New Object() {"Elite", "Network Card", "/drivers/elite-nic.inf"}, App.Rows("SELECT drmodel, drhardware, drlocation FROM pcdrivers").Rows(0).ItemArray)
-                    Assert.Equal(New Object() {"/drivers/elite-nic.inf"}, Column(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
+                    Assert.Equal(New Object() {"/drivers/elite-nic.inf"}, App.Cells(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
                 End Sub)
     End Sub
 
@@ -94,7 +90,7 @@ Public Class InventoryTests
                     knowledge.txtmemo.Text = "Use the vendor package"
                     knowledge.cmdsave.PerformClick()
                     Assert.Equal(New Object() {knowledge.txtdate.Text, "Install Notes", "Use the vendor package"}, App.Rows("SELECT knowdate, knowtype, knowdescription FROM knowledge WHERE knowtitle = 'Printer drivers'").Rows(0).ItemArray)
-                    Assert.Equal(New Object() {"Printer drivers", "VPN setup"}, Column(knowledge.KnowledgeDataGridView, "DataGridViewTextBoxColumn4"))
+                    Assert.Equal(New Object() {"Printer drivers", "VPN setup"}, App.Cells(knowledge.KnowledgeDataGridView, "DataGridViewTextBoxColumn4"))
                     knowledge.cmdadd.PerformClick()
                     knowledge.txttype.Text = ""
                     Assert.Equal("", knowledge.txttitle.Text & knowledge.txtmemo.Text)
@@ -182,7 +178,7 @@ Public Class InventoryTests
                     vendors.txtproduct.Text = "Laptops"
                     vendors.cmdsave.PerformClick()
                     Assert.Equal(New Object() {"Hank", "Laptops"}, App.Rows("SELECT vecontact, veproduct FROM vendors WHERE vename = 'Globex'").Rows(0).ItemArray)
-                    Assert.Equal(New Object() {"Acme", "Globex"}, Column(vendors.VendorsDataGridView, "vename"))
+                    Assert.Equal(New Object() {"Acme", "Globex"}, App.Cells(vendors.VendorsDataGridView, "vename"))
                     App.ClickRow(vendors.VendorsDataGridView, 0)
                     Assert.Equal(New String() {"Acme", "555-0100", ""}, New String() {vendors.txtname.Text, vendors.txtphone.Text, vendors.txtproduct.Text})
                 End Sub)

@@ -1,10 +1,12 @@
 Public Class ReportsTests
     Private Const Drivers As String = "INSERT INTO pcdrivers (drmodel, drhardware, drlocation) VALUES ('Elite', 'Video', '/drivers/elite-video.inf')"
 
+    ' The report window is open on the report and shows its rows; returns their second column.
     Private Shared Function Shown(ByVal report As String) As Object()
         Assert.True(Forms.frmreports.Visible)
         Assert.Equal(report, Forms.frmreports.Viewer1.ReportName.Text)
-        Return Forms.frmreports.Viewer1.Grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(1).Value).ToArray()
+        Dim grid As DataGridView = Forms.frmreports.Viewer1.Grid
+        Return App.Cells(grid, grid.Columns(1).Name)
     End Function
 
     <Fact>

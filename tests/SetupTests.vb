@@ -124,7 +124,7 @@ Public Class SetupTests
         Gui.Run(Sub()
                     App.Start(True, "INSERT INTO vendors (vename) VALUES ('Acme')").UpdateDataTablesToolStripMenuItem.PerformClick()
                     Dim tables As frmtables = Forms.frmtables
-                    Assert.Equal(7, tables.cmbtables.Items.Count)
+                    Assert.DoesNotContain("settings", tables.cmbtables.Items.Cast(Of String)())
                     tables.cmbtables.SelectedItem = "vendors"
                     Dim grid As DataGridView = tables.TablesDataGridView
                     Assert.Equal("Acme", grid.Rows(0).Cells("vename").Value)

@@ -13,6 +13,7 @@ Namespace Global.CrystalDecisions.Windows.Forms
         Public Sub New()
             Grid.Dock = System.Windows.Forms.DockStyle.Fill
             Grid.ReadOnly = True
+            Grid.AllowUserToAddRows = False
             ReportName.Dock = System.Windows.Forms.DockStyle.Top
             Controls.Add(Grid)
             Controls.Add(ReportName)
