@@ -2,7 +2,7 @@ Imports System.Diagnostics
 
 Public Class ExitTests
     Private Shared Function Xdotool(ByVal arguments As String) As String
-        Dim tool As Process = Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim tool As Process = Process.Start(New ProcessStartInfo("timeout", "30 xdotool " & arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim output As String = tool.StandardOutput.ReadToEnd()
         tool.WaitForExit()
         Return output

@@ -33,6 +33,19 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub LocatedDatabaseThatIsMissingFailsToOpenAndIsNotCreated()
+        Gui.Run(Sub()
+                    App.Start(True).Dispose()
+                    Dim missing As String = App.Database & ".gone"
+                    File.WriteAllText(App.Ini, missing & vbLf)
+                    Dim main As frmmain = Forms.frmmain
+                    main.Show()
+                    Assert.Equal("", main.txtkey.Text & main.txtcount.Text)
+                    Assert.False(File.Exists(missing))
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AboutShowsProductAndVersion()
         Gui.Run(Sub()
                     App.Start(True).AboutToolStripMenuItem.PerformClick()
