@@ -117,7 +117,6 @@ Partial Class frmknowledge
         Me.cmdemail.TabIndex = 14
         Me.cmdemail.Text = "E-Mail"
         Me.cmdemail.UseVisualStyleBackColor = True
-        Me.cmdemail.Visible = False
         '
         'cmdadd
         '

@@ -148,7 +148,6 @@ Public Class InventoryTests
                         Dim knowledge As frmknowledge = Forms.frmknowledge
                         knowledge.txttitle.Text = "VPN setup"
                         knowledge.txtmemo.Text = "Install the client"
-                        knowledge.cmdemail.Visible = True
                         knowledge.cmdemail.PerformClick()
                         Dim mail As frmsendmail = Forms.frmsendmail
                         Assert.Equal("VPN setup", mail.txtsubject.Text)
