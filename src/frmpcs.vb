@@ -261,6 +261,7 @@ Public Class frmpcs
         If frmmain.txtaudit.Text >= "FREE" And frmmain.txtcount.Text >= 10 Then
             MsgBox("You are only allowed 10 PC's in the FREE version", MsgBoxStyle.Exclamation, "Please Register")
         ElseIf frmmain.txtaudit.Text >= "B7005" Then
+            frmpcupdater.MdiParent = frmmain
             frmpcupdater.Show()
             ' Hiding the update button leaves the updater in add mode. The edit path hides the
             ' save button instead.
@@ -269,6 +270,7 @@ Public Class frmpcs
     End Sub
 
     Private Sub UpdateToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles UpdateToolStripMenuItem.Click
+        frmpcupdater.MdiParent = frmmain
         frmpcupdater.Show()
         frmpcupdater.cmdsave.Visible = False
         frmpcupdater.txttag.Text = PcinventoryDataGridView.Rows(PcinventoryDataGridView.CurrentRow.Index).Cells("DataGridViewTextBoxColumn1").Value.ToString

@@ -77,6 +77,23 @@ Public Class ComputersTests
     End Sub
 
     <Fact>
+    Public Sub AddAndUpdateOpenTheUpdaterAsOneChildWindow()
+        Gui.Run(Sub()
+                    Dim pcs As frmpcs = OpenComputers()
+                    App.ClickRow(pcs.PcinventoryDataGridView, 0)
+                    For Each opener As ToolStripItem In New ToolStripItem() {pcs.BindingNavigatorAddNewItem, pcs.UpdateToolStripMenuItem}
+                        Dim updater As frmpcupdater = Forms.frmpcupdater
+                        Dim created As Integer = 0
+                        AddHandler updater.HandleCreated, Sub() created += 1
+                        opener.PerformClick()
+                        Assert.Equal(1, created)
+                        Assert.Same(Forms.frmmain, updater.MdiParent)
+                        updater.cmdclose.PerformClick()
+                    Next
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PrintShowsTheListedPcsInTheReportViewer()
         Gui.Run(Sub()
                     Dim pcs As frmpcs = OpenComputers()
