@@ -17,7 +17,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub FirstStartAsksForTheDatabaseAndSaveLocatesIt()
+    Public Sub FirstStartAsksForTheDatabaseAndSaveLocatesItWithItsPcCount()
         Gui.Run(Sub()
                     Dim main As frmmain = App.Start(False)
                     Assert.Equal("", main.txtpath.Text)
@@ -29,6 +29,18 @@ Public Class StartTests
                     Assert.Equal(App.Database, File.ReadAllLines(App.Ini)(0))
                     Assert.Equal(App.Database, main.txtpath.Text)
                     Assert.Contains("Datapath is now saved", Messages)
+                    ' The window manager makes the main window active again once the path form has
+                    ' closed; Xvfb has none, so its Activated is raised here.
+                    GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, New Object() {EventArgs.Empty})
+                    main.ImportComputersToolStripMenuItem.PerformClick()
+                    Assert.True(Forms.frmimporter.Visible)
+                    Forms.frmimporter.Close()
+                    App.Execute("INSERT INTO pcinventory (ID) VALUES " & String.Join(", ", Enumerable.Range(1, 10).Select(Function(i) "('S" & i & "')")))
+                    main.LocateDatabaseToolStripMenuItem.PerformClick()
+                    Forms.frmdatapath.Button2.PerformClick()
+                    Messages.Clear()
+                    main.ImportComputersToolStripMenuItem.PerformClick()
+                    Assert.Equal(New String() {"You are only allowed 10 PC's in the FREE version"}, Messages)
                 End Sub)
     End Sub
 
@@ -41,6 +53,9 @@ Public Class StartTests
                     Dim main As frmmain = Forms.frmmain
                     main.Show()
                     Assert.Equal("", main.txtkey.Text & main.txtcount.Text)
+                    main.LocateDatabaseToolStripMenuItem.PerformClick()
+                    Forms.frmdatapath.Button2.PerformClick()
+                    Assert.Equal("", main.txtcount.Text)
                     Assert.False(File.Exists(missing))
                 End Sub)
     End Sub
