@@ -43,6 +43,7 @@ Partial Class frmdrivers
         Me.Label3 = New System.Windows.Forms.Label()
         Me.cmdaddnew = New System.Windows.Forms.Button()
         Me.file1 = New System.Windows.Forms.OpenFileDialog()
+        Me.diafolder1 = New System.Windows.Forms.FolderBrowserDialog()
         Me.rightclick1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.CopyDriverToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CopyAllDriversToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -504,6 +505,7 @@ Partial Class frmdrivers
     Friend WithEvents cmdclose As System.Windows.Forms.Button
     Friend WithEvents cmdaddnew As System.Windows.Forms.Button
     Friend WithEvents file1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents diafolder1 As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents rightclick1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents CopyDriverToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox

@@ -194,7 +194,17 @@ Public Class frmdrivers
     End Sub
 
     Private Sub CopyAllDriversToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyAllDriversToolStripMenuItem.Click
-
+        ' Every driver listed is copied into the chosen folder under its own name, replacing
+        ' older copies. Cancel copies nothing.
+        If diafolder1.ShowDialog() = DialogResult.OK Then
+            For Each row As DataGridViewRow In Me.DataGridView1.Rows
+                If Not row.IsNewRow Then
+                    Dim strfilename As String = row.Cells("DataGridViewTextBoxColumn4").Value.ToString
+                    System.IO.File.Copy(strfilename, diafolder1.SelectedPath & "\" & System.IO.Path.GetFileName(strfilename), True)
+                End If
+            Next
+            MsgBox("Backup Completed")
+        End If
     End Sub
 
     Private Sub cmdhide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdhide.Click

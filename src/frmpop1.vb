@@ -20,9 +20,9 @@ Public Class frmpop1
         stremp = Mid(stremp, 1, intTemp - 1)
         stremp = Path.GetFileNameWithoutExtension(strfilename)
         strcopy = Label2.Text
-        ' The copy keeps only the file name, without its extension; e.g. C:\drv\net.inf copied to
-        ' D:\bak gives D:\bak\net.
-        strPath = Label4.Text & "\" & stremp
+        ' The copy keeps the file name with its extension; e.g. C:\drv\net.inf copied to D:\bak
+        ' gives D:\bak\net.inf.
+        strPath = Label4.Text & "\" & stremp & strTemp
         ' True overwrites any file already at that path.
         System.IO.File.Copy(strcopy, strPath, True)
         MsgBox("Backup Completed")

@@ -6,6 +6,8 @@ Imports System.Threading
 ''' </summary>
 Public Module Gui
     Public ReadOnly Messages As New List(Of String)
+    ' How a folder dialog that a step opens is answered; OK keeps the path the step set on it.
+    Public DialogAnswer As DialogResult = DialogResult.OK
     Private invoker As Form
 
     Public Sub Run(ByVal steps As Action)
@@ -58,6 +60,8 @@ Public Module Gui
             If box.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
                 box.Close()
+            ElseIf box.GetType().Name = "DialogForm" Then
+                box.DialogResult = DialogAnswer
             End If
         Next
     End Sub

@@ -77,7 +77,30 @@ Public Class InventoryTests
                     copier.cmdcopy.PerformClick()
                     Assert.Contains("Backup Completed", Messages)
                 End Sub)
-        Assert.Equal("[Version]", File.ReadAllText(Path.Combine(folder, "to", "optiplex-sound")))
+        Assert.Equal("[Version]", File.ReadAllText(Path.Combine(folder, "to", "optiplex-sound.inf")))
+    End Sub
+
+    <Fact>
+    Public Sub CopyAllDriversCopiesEveryListedDriverIntoTheChosenFolder()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
+        Dim target As String = Path.Combine(folder, "to")
+        Directory.CreateDirectory(target)
+        File.WriteAllText(Path.Combine(folder, "sound.inf"), "sound")
+        File.WriteAllText(Path.Combine(folder, "video.sys"), "video")
+        File.WriteAllText(Path.Combine(target, "video.sys"), "older")
+        Gui.Run(Sub()
+                    App.Start(True, StartTests.TwoPcs, "INSERT INTO pcdrivers (drmodel, drhardware, drlocation) VALUES ('Elite', 'Sound', '" & Path.Combine(folder, "sound.inf") & "'), ('Elite', 'Video', '" & Path.Combine(folder, "video.sys") & "')").ToolDrivers.PerformClick()
+                    Dim finder As frmdrivers = Forms.frmdrivers
+                    finder.datacombo1.Text = "HP"
+                    finder.diafolder1.SelectedPath = target
+                    Gui.DialogAnswer = DialogResult.Cancel
+                    finder.CopyAllDriversToolStripMenuItem.PerformClick()
+                    Assert.False(File.Exists(Path.Combine(target, "sound.inf")))
+                    Gui.DialogAnswer = DialogResult.OK
+                    finder.CopyAllDriversToolStripMenuItem.PerformClick()
+                    Assert.Equal(New String() {"Backup Completed"}, Messages)
+                End Sub)
+        Assert.Equal(New String() {"sound", "video"}, New String() {File.ReadAllText(Path.Combine(target, "sound.inf")), File.ReadAllText(Path.Combine(target, "video.sys"))})
     End Sub
 
     <Fact>
