@@ -24,19 +24,14 @@ Public Class frmdatapath
             frmmain.txtpath.Text = line
         End Using
 
-        ' The main window counts the PCs only in its Load, so the count for the 10-PC limit is
-        ' taken again for the located file. A file that does not open leaves the count as it was.
-        Dim keyConnect As New OleDb.OleDbConnection("PROVIDER=Microsoft.jet.OLEDB.4.0;" & "DATA SOURCE =" & frmmain.txtpath.Text)
+        ' The count for the 10-PC limit is taken again for the located file. A file that does not
+        ' open leaves the count as it was.
         Try
-            keyConnect.Open()
-            Dim ds0 As New DataSet
-            Dim dta0 As New OleDb.OleDbDataAdapter("SELECT * FROM pcinventory", keyConnect)
-            dta0.Fill(ds0, "pcinventory")
-            frmmain.txtcount.Text = (ds0.Tables(0).Rows.Count)
+            frmmain.CountPcs()
         Catch ex As Exception
 
         Finally
-            keyConnect.Close()
+            frmmain.keyConnect.Close()
         End Try
 
         Me.Close()

@@ -146,9 +146,17 @@ Public Class frmmain
         End Try
 
         '------ count the computers in the inventory -------------
-
-        keyConnect.ConnectionString = "PROVIDER=Microsoft.jet.OLEDB.4.0;" & "DATA SOURCE =" & txtpath.Text
         ' This read is outside any Try, so a missing or unreadable database makes Load throw here.
+        CountPcs()
+
+    End Sub
+
+    ''' <summary>
+    ''' Counts the computers in the database at txtpath into txtcount. frmdatapath calls it again
+    ''' for a newly located file.
+    ''' </summary>
+    Friend Sub CountPcs()
+        keyConnect.ConnectionString = "PROVIDER=Microsoft.jet.OLEDB.4.0;" & "DATA SOURCE =" & txtpath.Text
         keyConnect.Open()
         Dim ds0 As New DataSet
         Dim dta0 As OleDb.OleDbDataAdapter
@@ -161,8 +169,6 @@ Public Class frmmain
         ' check on import.
         txtcount.Text = (ds0.Tables(0).Rows.Count)
         keyConnect.Close()
-
-
     End Sub
 
     Private Sub BackupDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupDatabaseToolStripMenuItem.Click
