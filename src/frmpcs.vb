@@ -10,11 +10,13 @@ Imports CrystalDecisions.Shared
 ''' </summary>
 Public Class frmpcs
     Private Sub PcinventoryBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PcinventoryBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit push any edit still open in a bound control into the table, so
-        ' Update writes it too.
+        ' Validate and EndEdit push any edit still open in a bound control or in the grid's cell
+        ' and row into the table, so Update writes it too. The grid lists the table last loaded.
         Me.Validate()
         Me.PcinventoryBindingSource.EndEdit()
-        Me.PcinventoryTableAdapter.Update(Me.TechnodataDataSet.pcinventory)
+        Me.PcinventoryDataGridView.EndEdit()
+        Me.BindingContext(Me.PcinventoryDataGridView.DataSource).EndCurrentEdit()
+        Me.PcinventoryTableAdapter.Update(Me.PcinventoryDataGridView.DataSource)
 
     End Sub
 
@@ -32,6 +34,9 @@ Public Class frmpcs
         Combo1.Items.Add("Processor")
         Combo1.Items.Add("Memory")
         Combo1.Items.Add("Make")
+        ' The delete button's handler deletes the grid's row itself and reloads the list, so the
+        ' navigator does not also remove a row of the reloaded list.
+        PcinventoryBindingNavigator.DeleteItem = Nothing
 
         ' The connection is opened here, so Fill leaves it open afterwards. Each Close below is
         ' what releases the database file.
@@ -179,6 +184,8 @@ Public Class frmpcs
     End Sub
 
     Private Sub PcinventoryDataGridView_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PcinventoryDataGridView.Click
+        ' The placeholder new row, or an empty list, has no values to copy.
+        If PcinventoryDataGridView.CurrentRow Is Nothing OrElse PcinventoryDataGridView.CurrentRow.IsNewRow Then Exit Sub
         ' Copies the clicked row into the filter boxes so a Filter button then finds rows that
         ' start with the same value.
         txtmemory.Text = PcinventoryDataGridView.Rows(PcinventoryDataGridView.CurrentRow.Index).Cells("DataGridViewTextBoxColumn14").Value.ToString
@@ -188,6 +195,7 @@ Public Class frmpcs
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BindingNavigatorDeleteItem.Click
+        If PcinventoryDataGridView.CurrentRow Is Nothing OrElse PcinventoryDataGridView.CurrentRow.IsNewRow Then Exit Sub
         Dim CMD1 As String
         ' The delete keys on pcserial, so every row sharing that serial is removed. A Null serial
         ' gives an empty string, which matches only rows whose serial is an empty string.
@@ -205,7 +213,8 @@ Public Class frmpcs
             cn.Close()
         End Try
 
-        ' Reloads the whole table so the deleted row disappears. Any active filter is dropped.
+        ' Reloads the whole table so the deleted row disappears from the grid, the navigator, the
+        ' count and the report. Any active filter is dropped.
         DbConnect1.ConnectionString = "PROVIDER=Microsoft.jet.OLEDB.4.0;DATA SOURCE =" & frmmain.txtpath.Text
         DbConnect1.Open()
         Dim ds4 As New DataSet
@@ -216,6 +225,8 @@ Public Class frmpcs
         da4.Fill(ds4, "pcinventory")
         DbConnect1.Close()
         PcinventoryDataGridView.DataSource = ds4.Tables("pcinventory")
+        PcinventoryBindingSource.DataSource = ds4.Tables("pcinventory")
+        Label2.Text = PcinventoryBindingSource.List.Count
 
     End Sub
 
@@ -234,6 +245,7 @@ Public Class frmpcs
 
         PcinventoryDataGridView.DataSource = ds.Tables("pcinventory")
         PcinventoryBindingSource.DataSource = ds.Tables("pcinventory")
+        Label2.Text = PcinventoryBindingSource.List.Count
     End Sub
 
     Private Sub cmdsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsite.Click
@@ -251,6 +263,7 @@ Public Class frmpcs
 
         PcinventoryDataGridView.DataSource = ds.Tables("pcinventory")
         PcinventoryBindingSource.DataSource = ds.Tables("pcinventory")
+        Label2.Text = PcinventoryBindingSource.List.Count
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BindingNavigatorAddNewItem.Click
@@ -270,6 +283,7 @@ Public Class frmpcs
     End Sub
 
     Private Sub UpdateToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles UpdateToolStripMenuItem.Click
+        If PcinventoryDataGridView.CurrentRow Is Nothing OrElse PcinventoryDataGridView.CurrentRow.IsNewRow Then Exit Sub
         frmpcupdater.MdiParent = frmmain
         frmpcupdater.Show()
         frmpcupdater.cmdsave.Visible = False
@@ -305,6 +319,7 @@ Public Class frmpcs
     End Sub
 
     Private Sub DeleteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteToolStripMenuItem.Click
+        If PcinventoryDataGridView.CurrentRow Is Nothing OrElse PcinventoryDataGridView.CurrentRow.IsNewRow Then Exit Sub
         Dim CMD1 As String
         Dim serial As String = PcinventoryDataGridView.Rows(PcinventoryDataGridView.CurrentRow.Index).Cells("DataGridViewTextBoxColumn10").Value.ToString
         CMD1 = "DELETE FROM pcinventory WHERE pcserial= ?;"
@@ -332,6 +347,8 @@ Public Class frmpcs
         da4.Fill(ds4, "pcinventory")
         DbConnect1.Close()
         PcinventoryDataGridView.DataSource = ds4.Tables("pcinventory")
+        PcinventoryBindingSource.DataSource = ds4.Tables("pcinventory")
+        Label2.Text = PcinventoryBindingSource.List.Count
 
     End Sub
 

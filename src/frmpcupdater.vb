@@ -75,6 +75,10 @@ Public Class frmpcupdater
             txttag.Text = ""
             txttag.Focus()
         Catch ex As Exception
+            ' For example a tag that is already stored: the fields stay for the user to correct.
+            MsgBox(ex.Message)
+        Finally
+            conts.Close()
         End Try
     End Sub
 

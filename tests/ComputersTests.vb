@@ -45,6 +45,10 @@ Public Class ComputersTests
                     Dim pcs As frmpcs = OpenComputers()
                     App.ClickRow(pcs.PcinventoryDataGridView, 1)
                     Assert.Equal(New String() {"8GB", "OFFICE02", "ADMIN", "South"}, New String() {pcs.txtmemory.Text, pcs.txtname.Text, pcs.txtdomain.Text, pcs.txtsite.Text})
+                    pcs.txtname.Text = "NONE"
+                    pcs.cmdfilter2.PerformClick()
+                    App.Click(pcs.PcinventoryDataGridView)
+                    Assert.Equal("NONE", pcs.txtname.Text)
                 End Sub)
     End Sub
 
@@ -56,9 +60,15 @@ Public Class ComputersTests
                     pcs.BindingNavigatorDeleteItem.PerformClick()
                     Assert.Equal(New Object() {"S2"}, App.Column("SELECT pcserial FROM pcinventory"))
                     Assert.Equal(New Object() {"OFFICE02"}, Names(pcs))
+                    Assert.Equal("1", pcs.Label2.Text)
+                    Assert.Equal(1, pcs.PcinventoryBindingSource.Count)
                     App.ClickRow(pcs.PcinventoryDataGridView, 0)
                     pcs.DeleteToolStripMenuItem.PerformClick()
                     Assert.Empty(App.Column("SELECT pcserial FROM pcinventory"))
+                    Assert.Equal("0", pcs.Label2.Text)
+                    pcs.BindingNavigatorDeleteItem.PerformClick()
+                    pcs.DeleteToolStripMenuItem.PerformClick()
+                    Assert.Empty(Messages)
                 End Sub)
     End Sub
 
@@ -121,6 +131,12 @@ Public Class ComputersTests
                     Assert.Contains("New PC tag T3 completed", Messages)
                     Assert.Equal("", updater.txtserial.Text)
                     Assert.Equal(New Object() {"T3", "NEW03"}, App.Rows("SELECT ID, pcname FROM pcinventory WHERE pcserial = 'S3'").Rows(0).ItemArray)
+                    Messages.Clear()
+                    updater.txttag.Text = "T3"
+                    updater.txtserial.Text = "S4"
+                    updater.cmdsave.PerformClick()
+                    Assert.Single(Messages)
+                    Assert.Equal("S4", updater.txtserial.Text)
                     updater.cmdclose.PerformClick()
                 End Sub)
         Gui.Run(Sub()
