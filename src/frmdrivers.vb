@@ -58,10 +58,11 @@ Public Class frmdrivers
 
             Dim adb As OleDbDataAdapter
             Dim dsnn As New DataSet
-            Dim sqq As String = "SELECT DISTINCT (permodel) FROM Perlist"
-            adb = New OleDbDataAdapter(sqq, dbconnect2)
+            Dim sqq As String = "SELECT DISTINCT (permodel) FROM Perlist WHERE permanu= ?;"
+            adb = New OleDbDataAdapter(sqq, makeconnection)
+            adb.SelectCommand.Parameters.AddWithValue("@permanu", Me.datacombo1.Text)
             adb.Fill(dsnn, "Perlist")
-            Dbconnect2.Close()
+            makeconnection.Close()
             datacombo2.DisplayMember = "permodel"
             datacombo2.DataSource = dsnn.Tables("Perlist")
         End If
@@ -118,10 +119,10 @@ Public Class frmdrivers
     End Sub
 
     Private Sub cmdbrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdbrowse.Click
-        ' On Cancel, FileName keeps its previous value, which starts as "OpenFileDialog1" from the
-        ' designer.
-        file1.ShowDialog()
-        txtlocation.Text = file1.FileName
+        ' On Cancel the location box keeps what it had.
+        If file1.ShowDialog() = DialogResult.OK Then
+            txtlocation.Text = file1.FileName
+        End If
     End Sub
 
     Private Sub cmdadd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdadd.Click
@@ -147,7 +148,7 @@ Public Class frmdrivers
             Combohardware.Text = "Select One"
             txtlocation.Text = ""
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             conn.Close()
         End Try
@@ -186,8 +187,9 @@ Public Class frmdrivers
     End Sub
 
     Private Sub CopyDriverToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyDriverToolStripMenuItem.Click
-        ' The column is found by its designer name and is bound to drlocation. CurrentRow is
-        ' Nothing when the grid has no rows.
+        ' The column is found by its designer name and is bound to drlocation. With no rows, or on
+        ' the placeholder new row, there is no driver to copy.
+        If Me.DataGridView1.CurrentRow Is Nothing OrElse Me.DataGridView1.CurrentRow.IsNewRow Then Exit Sub
         Me.TextBox1.Text = Me.DataGridView1.Rows(Me.DataGridView1.CurrentRow.Index).Cells("DataGridViewTextBoxColumn4").Value.ToString
         frmpop1.Show()
         frmpop1.Label2.Text = Me.DataGridView1.Rows(Me.DataGridView1.CurrentRow.Index).Cells("DataGridViewTextBoxColumn4").Value.ToString
@@ -213,11 +215,13 @@ Public Class frmdrivers
     End Sub
 
     Private Sub PcdriversBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PcdriversBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit commit the pending cell edit before Update writes
-        ' TechnodataDataSet.pcdrivers.
+        ' Validate and the EndEdit calls commit the pending cell and row edit before Update writes the
+        ' drivers the grid lists: the table last loaded, or TechnodataDataSet.pcdrivers before any.
         Me.Validate()
         Me.PcdriversBindingSource.EndEdit()
-        Me.PcdriversTableAdapter.Update(Me.TechnodataDataSet.pcdrivers)
+        Me.DataGridView1.EndEdit()
+        Me.BindingContext(Me.DataGridView1.DataSource).EndCurrentEdit()
+        Me.PcdriversTableAdapter.Update(If(TryCast(Me.DataGridView1.DataSource, DataTable), Me.TechnodataDataSet.pcdrivers))
 
     End Sub
 

@@ -160,7 +160,7 @@ Partial Class frmknowledge
         Me.txtmemo.Location = New System.Drawing.Point(89, 148)
         Me.txtmemo.Multiline = True
         Me.txtmemo.Name = "txtmemo"
-        Me.txtmemo.ScrollBars = System.Windows.Forms.ScrollBars.Horizontal
+        Me.txtmemo.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.txtmemo.Size = New System.Drawing.Size(565, 259)
         Me.txtmemo.TabIndex = 9
         '

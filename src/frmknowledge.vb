@@ -48,10 +48,14 @@ Public Class frmknowledge
         Close()
     End Sub
     Private Sub KnowledgeBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KnowledgeBindingNavigatorSaveItem.Click
-        ' Validate commits the focused control's edit before EndEdit pushes it into the row.
+        ' Validate commits the focused control's edit before EndEdit pushes it into the row. The
+        ' grid lists the table last loaded, so its cell and row edits are ended and that table is
+        ' written.
         Me.Validate()
         Me.KnowledgeBindingSource.EndEdit()
-        Me.KnowledgeTableAdapter.Update(Me.TechnodataDataSet.knowledge)
+        Me.KnowledgeDataGridView.EndEdit()
+        Me.BindingContext(Me.KnowledgeDataGridView.DataSource).EndCurrentEdit()
+        Me.KnowledgeTableAdapter.Update(Me.KnowledgeDataGridView.DataSource)
 
     End Sub
     Private Sub frmknowledge_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load

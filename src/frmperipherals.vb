@@ -2,10 +2,14 @@ Imports System.Data.OleDb
 Public Class frmperipherals
 
     Private Sub PerlistBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PerlistBindingNavigatorSaveItem.Click
-        ' Validate pushes the focused control's pending edit before EndEdit commits the row.
+        ' Validate pushes the focused control's pending edit before EndEdit commits the row. The
+        ' grid lists the table last loaded, so its cell and row edits are ended and that table is
+        ' written.
         Me.Validate()
         Me.PerlistBindingSource.EndEdit()
-        Me.PerlistTableAdapter.Update(Me.TechnodataDataSet.Perlist)
+        Me.PerlistDataGridView.EndEdit()
+        Me.BindingContext(Me.PerlistDataGridView.DataSource).EndCurrentEdit()
+        Me.PerlistTableAdapter.Update(Me.PerlistDataGridView.DataSource)
 
     End Sub
 
@@ -27,7 +31,7 @@ Public Class frmperipherals
         perAdapter.Fill(perData, "Perlist")
         perConnection1.Close()
         ' Binding to this table replaces PerlistBindingSource as the grid's source, so the
-        ' navigator's save never sees these rows.
+        ' navigator's save writes this table.
         PerlistDataGridView.DataSource = perData.Tables("Perlist")
     End Sub
 
@@ -58,6 +62,7 @@ Public Class frmperipherals
             connection.Open()
             command.ExecuteNonQuery()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             connection.Close()
         End Try

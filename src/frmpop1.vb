@@ -3,8 +3,10 @@ Public Class frmpop1
 
     Private Sub cmdbrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdbrowse.Click
         ' Browse to a folder to copy the a file to 
-        diafolder1.ShowDialog()
-        Label4.Text = diafolder1.SelectedPath
+        ' On Cancel the label keeps the folder, or the prompt, that it had.
+        If diafolder1.ShowDialog() = DialogResult.OK Then
+            Label4.Text = diafolder1.SelectedPath
+        End If
     End Sub
 
     Private Sub cmdcopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcopy.Click
@@ -17,15 +19,21 @@ Public Class frmpop1
         intTemp = InStrRev(strfilename, "\")
         stremp = Mid(strfilename, intTemp + 1)
         intTemp = InStr(stremp, ".")
-        stremp = Mid(stremp, 1, intTemp - 1)
+        ' A name with no dot has no extension to cut off.
+        If intTemp > 0 Then stremp = Mid(stremp, 1, intTemp - 1)
         stremp = Path.GetFileNameWithoutExtension(strfilename)
         strcopy = Label2.Text
         ' The copy keeps the file name with its extension; e.g. C:\drv\net.inf copied to D:\bak
         ' gives D:\bak\net.inf.
         strPath = Label4.Text & "\" & stremp & strTemp
-        ' True overwrites any file already at that path.
-        System.IO.File.Copy(strcopy, strPath, True)
-        MsgBox("Backup Completed")
+        ' True overwrites any file already at that path. A copy that fails, for example before a
+        ' folder is chosen, says why.
+        Try
+            System.IO.File.Copy(strcopy, strPath, True)
+            MsgBox("Backup Completed")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub cmdclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdclose.Click

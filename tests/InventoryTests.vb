@@ -4,6 +4,7 @@ Public Class InventoryTests
     Private Const Drivers As String = "INSERT INTO pcdrivers (drmodel, drhardware, drlocation) VALUES " &
         "('Optiplex', 'Sound', '/drivers/optiplex-sound.inf'), ('Elite', 'Video', '/drivers/elite-video.inf'), ('LBP6030', 'Printer', '/drivers/lbp6030.inf')"
     Private Const Printer As String = "INSERT INTO Perlist (permanu, permodel, perclass, perlocation, perserial) VALUES ('Canon', 'LBP6030', 'Printer', 'Office', 'P1')"
+    Private Const Scanner As String = "INSERT INTO Perlist (permanu, permodel, perclass, perlocation, perserial) VALUES ('Epson', 'V600', 'Scanner', 'Lab', 'P2')"
 
     <Fact>
     Public Sub PeripheralsListSaveAndRowClick()
@@ -22,13 +23,16 @@ Public Class InventoryTests
                     Assert.Equal(New Object() {"LBP6030", "V600"}, App.Cells(peripherals.PerlistDataGridView, "DataGridViewTextBoxColumn3"))
                     App.ClickRow(peripherals.PerlistDataGridView, 0)
                     Assert.Equal(New String() {"Canon", "LBP6030", "Printer", "Office", "P1"}, New String() {peripherals.txtman.Text, peripherals.txtmodel.Text, peripherals.txtclass.Text, peripherals.txtlocation.Text, peripherals.txtserial.Text})
+                    App.Execute("CREATE TRIGGER refuse BEFORE INSERT ON Perlist BEGIN SELECT RAISE(ABORT, 'Perlist is full'); END")
+                    peripherals.cmdsave.PerformClick()
+                    Assert.Contains(Messages, Function(m) m.Contains("Perlist is full"))
                 End Sub)
     End Sub
 
     <Fact>
     Public Sub DriversFollowManufacturerAndModelInPcAndPeripheralMode()
         Gui.Run(Sub()
-                    App.Start(True, StartTests.TwoPcs, Printer, Drivers).ToolDrivers.PerformClick()
+                    App.Start(True, StartTests.TwoPcs, Printer, Scanner, Drivers).ToolDrivers.PerformClick()
                     Dim finder As frmdrivers = Forms.frmdrivers
                     Assert.Equal("Optiplex", finder.datacombo2.Text)
                     Assert.Equal(New Object() {"/drivers/optiplex-sound.inf"}, App.Cells(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
@@ -38,7 +42,13 @@ Public Class InventoryTests
                     App.Click(finder.perbox)
                     Assert.False(finder.pcbox.Checked)
                     Assert.Equal("LBP6030", finder.datacombo2.Text)
+                    Assert.Equal(1, finder.datacombo2.Items.Count)
                     Assert.Equal(New Object() {"/drivers/lbp6030.inf"}, App.Cells(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
+                    finder.datacombo1.Text = "Epson"
+                    Assert.Equal("V600", finder.datacombo2.Text)
+                    Assert.Empty(App.Cells(finder.DataGridView1, "DataGridViewTextBoxColumn4"))
+                    finder.CopyDriverToolStripMenuItem.PerformClick()
+                    Assert.False(Forms.frmpop1.Visible)
                 End Sub)
     End Sub
 
@@ -65,19 +75,33 @@ Public Class InventoryTests
         Directory.CreateDirectory(Path.Combine(folder, "to"))
         Dim driver As String = Path.Combine(folder, "optiplex-sound.inf")
         File.WriteAllText(driver, "[Version]")
+        File.WriteAllText(Path.Combine(folder, "README"), "notes")
         Gui.Run(Sub()
-                    App.Start(True, StartTests.TwoPcs, "INSERT INTO pcdrivers (drmodel, drhardware, drlocation) VALUES ('Elite', 'Sound', '" & driver & "')").ToolDrivers.PerformClick()
+                    App.Start(True, StartTests.TwoPcs, "INSERT INTO pcdrivers (drmodel, drhardware, drlocation) VALUES ('Elite', 'Sound', '" & driver & "'), ('Elite', 'Notes', '" & Path.Combine(folder, "README") & "')").ToolDrivers.PerformClick()
                     Dim finder As frmdrivers = Forms.frmdrivers
                     finder.datacombo1.Text = "HP"
                     finder.DataGridView1.CurrentCell = finder.DataGridView1.Rows(0).Cells("DataGridViewTextBoxColumn4")
                     finder.CopyDriverToolStripMenuItem.PerformClick()
                     Dim copier As frmpop1 = Forms.frmpop1
                     Assert.Equal(driver, copier.Label2.Text)
-                    copier.Label4.Text = Path.Combine(folder, "to")
+                    Dim prompt As String = copier.Label4.Text
+                    Gui.DialogAnswer = DialogResult.Cancel
+                    copier.cmdbrowse.PerformClick()
+                    Gui.DialogAnswer = DialogResult.OK
+                    Assert.Equal(prompt, copier.Label4.Text)
+                    copier.cmdcopy.PerformClick()
+                    Assert.Single(Messages)
+                    Assert.DoesNotContain("Backup Completed", Messages)
+                    copier.diafolder1.SelectedPath = Path.Combine(folder, "to")
+                    copier.cmdbrowse.PerformClick()
                     copier.cmdcopy.PerformClick()
                     Assert.Contains("Backup Completed", Messages)
+                    finder.DataGridView1.CurrentCell = finder.DataGridView1.Rows(1).Cells("DataGridViewTextBoxColumn4")
+                    finder.CopyDriverToolStripMenuItem.PerformClick()
+                    copier.cmdcopy.PerformClick()
                 End Sub)
         Assert.Equal("[Version]", File.ReadAllText(Path.Combine(folder, "to", "optiplex-sound.inf")))
+        Assert.Equal("notes", File.ReadAllText(Path.Combine(folder, "to", "README")))
     End Sub
 
     <Fact>
@@ -206,28 +230,33 @@ Public Class InventoryTests
                 End Sub)
     End Sub
 
+    ' Types a value into a cell of the grid's first row, as a user does before pressing Save.
+    Private Shared Sub Edit(ByVal grid As DataGridView, ByVal column As String, ByVal value As String)
+        grid.CurrentCell = grid.Rows(0).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = value
+    End Sub
+
     <Fact>
-    Public Sub SaveButtonsWriteTheirDataSetTables()
+    Public Sub SaveButtonsWriteTheGridEdits()
         Gui.Run(Sub()
-                    Dim main As frmmain = App.Start(True)
+                    Dim main As frmmain = App.Start(True, StartTests.TwoPcs, Printer, Drivers, "INSERT INTO knowledge (knowtitle) VALUES ('VPN setup')")
                     main.Toolpc.PerformClick()
-                    Dim added As technodataDataSet.pcinventoryRow = Forms.frmpcs.TechnodataDataSet.pcinventory.NewpcinventoryRow()
-                    added.pcserial = "S3"
-                    Forms.frmpcs.TechnodataDataSet.pcinventory.AddpcinventoryRow(added)
+                    Edit(Forms.frmpcs.PcinventoryDataGridView, "DataGridViewTextBoxColumn2", "LAB09")
                     Forms.frmpcs.PcinventoryBindingNavigatorSaveItem.PerformClick()
                     main.Toolperfs.PerformClick()
-                    Forms.frmperipherals.TechnodataDataSet.Perlist.AddPerlistRow("Canon", "MF4", "Printer", "Desk", "", "C1")
+                    Edit(Forms.frmperipherals.PerlistDataGridView, "DataGridViewTextBoxColumn3", "LBP7000")
                     Forms.frmperipherals.PerlistBindingNavigatorSaveItem.PerformClick()
                     main.ToolDrivers.PerformClick()
-                    Forms.frmdrivers.TechnodataDataSet.pcdrivers.AddpcdriversRow("MF4", "Printer", "/drivers/mf4.inf")
+                    Edit(Forms.frmdrivers.DataGridView1, "DataGridViewTextBoxColumn4", "/drivers/optiplex-audio.inf")
                     Forms.frmdrivers.PcdriversBindingNavigatorSaveItem.PerformClick()
                     main.ToolStripButton1.PerformClick()
-                    Forms.frmknowledge.TechnodataDataSet.knowledge.AddknowledgeRow("1/2/2024", "Help Topics", "Toner", "Replace the toner")
+                    Edit(Forms.frmknowledge.KnowledgeDataGridView, "DataGridViewTextBoxColumn4", "VPN client")
                     Forms.frmknowledge.KnowledgeBindingNavigatorSaveItem.PerformClick()
-                    Assert.Equal(New Object() {"S3"}, App.Column("SELECT pcserial FROM pcinventory"))
-                    Assert.Equal(New Object() {"C1"}, App.Column("SELECT perserial FROM Perlist"))
-                    Assert.Contains("/drivers/mf4.inf", App.Column("SELECT drlocation FROM pcdrivers"))
-                    Assert.Equal(New Object() {"Toner"}, App.Column("SELECT knowtitle FROM knowledge"))
+                    Assert.Equal(New Object() {"LAB09", "OFFICE02"}, App.Column("SELECT pcname FROM pcinventory ORDER BY ID"))
+                    Assert.Equal(New Object() {"LBP7000"}, App.Column("SELECT permodel FROM Perlist"))
+                    Assert.Equal(New Object() {"/drivers/optiplex-audio.inf", "/drivers/elite-video.inf", "/drivers/lbp6030.inf"}, App.Column("SELECT drlocation FROM pcdrivers ORDER BY ID"))
+                    Assert.Equal(New Object() {"VPN client"}, App.Column("SELECT knowtitle FROM knowledge"))
                 End Sub)
     End Sub
 End Class
