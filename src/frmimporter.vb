@@ -54,6 +54,11 @@ Public Class frmimporter
             End If
 
             System.Console.WriteLine(_file.Name)
+            ' Each file starts with empty values, so a name that it lacks is not taken from the
+            ' previous file.
+            For Each box As Control In Me.Controls
+                If TypeOf box Is TextBox AndAlso box.Name.StartsWith("Pc") Then box.Text = ""
+            Next
             reader = New Microsoft.VisualBasic.FileIO.TextFieldParser(txtcsv.Text + "\" + _file.Name)
 
             Using reader
@@ -72,8 +77,8 @@ Public Class frmimporter
                             Do Until currentField = 1
 
                                 ' Each row needs at least five fields, with the field name in the
-                                ' fourth and its value in the fifth. A shorter row raises an error
-                                ' that the Catch for malformed lines below does not handle.
+                                ' fourth and its value in the fifth. A shorter row is skipped.
+                                If currentRow.Length < 5 Then Exit Do
                                 TextBox1.Text = currentRow(0)
                                 TextBox2.Text = currentRow(1)
                                 TextBox3.Text = currentRow(2)
@@ -81,9 +86,7 @@ Public Class frmimporter
                                 TextBox4.Text = currentRow(3)
                                 TextBox5.Text = currentRow(4)
 
-                                ' The boxes are not cleared between files, so a name missing from
-                                ' this file keeps the previous file's value. If a name repeats
-                                ' within a file, the last row wins.
+                                ' If a name repeats within a file, the last row wins.
                                 If TextBox4.Text = "Computer Name" Then
                                     PcnameTextBox.Text = TextBox5.Text
                                 ElseIf TextBox4.Text = "Network Domain" Then
@@ -187,6 +190,8 @@ Public Class frmimporter
                 dbcommand2.Parameters.AddWithValue("@pcserial", PcserialTextBox.Text)
                 Try
                     rowsaffected2 = dbcommand2.ExecuteNonQuery
+                    ' No stored machine has this serial, so the insert failed for another reason.
+                    If rowsaffected2 = 0 Then MsgBox(ex.Message)
                     Label4.Text = rowsaffected2 + Label4.Text
                     ' The bar moves only on updates and is set to full after the loop.
                     Bar1.Increment(rowsaffected2)

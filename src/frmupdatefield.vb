@@ -24,12 +24,12 @@ Public Class frmupdatefield
             Dim Howmany As Integer = comm.ExecuteNonQuery
             ' Adds numerically to keep a running total across clicks, e.g. 3 + "5" shows 8.
             Label4.Text = Howmany + Label4.Text
+            MsgBox("All updated")
         Catch ex As Exception
             MessageBox.Show(ex.Message()) 'show what went wrong
         Finally
             conn.Close()
         End Try
-        MsgBox("All updated")
     End Sub
 
 End Class

@@ -41,9 +41,13 @@ Public Class SetupTests
     <Fact>
     Public Sub ImportAddsEachAuditedMachine()
         Gui.Run(Sub()
-                    Dim importer As frmimporter = Import(App.Start(True), AuditFolder(Audit("SA", "LAB01"), Audit("SB", "LAB02")))
+                    ' Each audit lacks a name that the other has, and one has a line too short to hold a name and value.
+                    Dim named() As String = Audit("SA", "LAB01")
+                    Dim sized() As String = Audit("SB", "LAB02")
+                    Dim importer As frmimporter = Import(App.Start(True), AuditFolder(New String() {named(0), named(1), "Audit complete"}, New String() {sized(1), sized(2)}))
                     Assert.Equal("2", importer.Label3.Text)
-                    Assert.Equal(New Object() {"SA", "LAB01", "8GB"}, App.Rows("SELECT ID, pcname, pcmemory FROM pcinventory WHERE pcserial = 'SA'").Rows(0).ItemArray)
+                    Assert.Equal(New Object() {"SA", "LAB01", ""}, App.Rows("SELECT ID, pcname, pcmemory FROM pcinventory WHERE pcserial = 'SA'").Rows(0).ItemArray)
+                    Assert.Equal(New Object() {"SB", "", "8GB"}, App.Rows("SELECT ID, pcname, pcmemory FROM pcinventory WHERE pcserial = 'SB'").Rows(0).ItemArray)
                     Assert.Contains("Your database is now ready", Messages)
                 End Sub)
     End Sub
