@@ -134,7 +134,7 @@ Partial Class frmpcs
         Me.PcinventoryBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.PcinventoryBindingNavigator.BindingSource = Me.PcinventoryBindingSource
         Me.PcinventoryBindingNavigator.CountItem = Me.BindingNavigatorCountItem
-        Me.PcinventoryBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.PcinventoryBindingNavigator.DeleteItem = Nothing
         Me.PcinventoryBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.PcinventoryBindingNavigatorSaveItem, Me.PrintToolStripButton})
         Me.PcinventoryBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.PcinventoryBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem

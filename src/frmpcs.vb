@@ -34,9 +34,6 @@ Public Class frmpcs
         Combo1.Items.Add("Processor")
         Combo1.Items.Add("Memory")
         Combo1.Items.Add("Make")
-        ' The delete button's handler deletes the grid's row itself and reloads the list, so the
-        ' navigator does not also remove a row of the reloaded list.
-        PcinventoryBindingNavigator.DeleteItem = Nothing
 
         ' The connection is opened here, so Fill leaves it open afterwards. Each Close below is
         ' what releases the database file.
@@ -194,6 +191,10 @@ Public Class frmpcs
         txtsite.Text = PcinventoryDataGridView.Rows(PcinventoryDataGridView.CurrentRow.Index).Cells("DataGridViewTextBoxColumn4").Value.ToString
     End Sub
 
+    ''' <summary>
+    ''' The navigator's DeleteItem is Nothing, so only this handler deletes: the grid's row, then
+    ''' the list is reloaded, and the navigator does not also remove a row of the reloaded list.
+    ''' </summary>
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BindingNavigatorDeleteItem.Click
         If PcinventoryDataGridView.CurrentRow Is Nothing OrElse PcinventoryDataGridView.CurrentRow.IsNewRow Then Exit Sub
         Dim CMD1 As String

@@ -57,6 +57,7 @@ Public Class ComputersTests
         Gui.Run(Sub()
                     Dim pcs As frmpcs = OpenComputers()
                     App.ClickRow(pcs.PcinventoryDataGridView, 0)
+                    Assert.True(pcs.BindingNavigatorDeleteItem.Enabled)
                     pcs.BindingNavigatorDeleteItem.PerformClick()
                     Assert.Equal(New Object() {"S2"}, App.Column("SELECT pcserial FROM pcinventory"))
                     Assert.Equal(New Object() {"OFFICE02"}, Names(pcs))
