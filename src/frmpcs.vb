@@ -12,11 +12,14 @@ Public Class frmpcs
     Private Sub PcinventoryBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PcinventoryBindingNavigatorSaveItem.Click
         ' Validate and EndEdit push any edit still open in a bound control or in the grid's cell
         ' and row into the table, so Update writes it too. The grid lists the table last loaded.
+        ' Only edited PCs are written: a PC is added through Add, within the free version's limit.
         Me.Validate()
         Me.PcinventoryBindingSource.EndEdit()
         Me.PcinventoryDataGridView.EndEdit()
         Me.BindingContext(Me.PcinventoryDataGridView.DataSource).EndCurrentEdit()
-        Me.PcinventoryTableAdapter.Update(Me.PcinventoryDataGridView.DataSource)
+        Dim edited As DataTable = Me.PcinventoryDataGridView.DataSource.GetChanges(DataRowState.Modified)
+        If edited IsNot Nothing Then Me.PcinventoryTableAdapter.Update(edited)
+        Me.PcinventoryDataGridView.DataSource.AcceptChanges()
 
     End Sub
 

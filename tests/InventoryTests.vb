@@ -243,6 +243,8 @@ Public Class InventoryTests
                     Dim main As frmmain = App.Start(True, StartTests.TwoPcs, Printer, Drivers, "INSERT INTO knowledge (knowtitle) VALUES ('VPN setup')")
                     main.Toolpc.PerformClick()
                     Edit(Forms.frmpcs.PcinventoryDataGridView, "DataGridViewTextBoxColumn2", "LAB09")
+                    CType(Forms.frmpcs.PcinventoryDataGridView.DataSource, DataTable).Rows.Add("S3")
+                    Forms.frmpcs.PcinventoryBindingNavigatorSaveItem.PerformClick()
                     Forms.frmpcs.PcinventoryBindingNavigatorSaveItem.PerformClick()
                     main.Toolperfs.PerformClick()
                     Edit(Forms.frmperipherals.PerlistDataGridView, "DataGridViewTextBoxColumn3", "LBP7000")
