@@ -21,6 +21,8 @@ Public Class frmtables
             adapter.Fill(data, cmbtables.Text)
             connection.Close()
             table = data.Tables(cmbtables.Text)
+            ' PCs are added through Add and Import Computers, within the free version's limit.
+            TablesDataGridView.AllowUserToAddRows = (cmbtables.Text <> "pcinventory")
             TablesDataGridView.DataSource = table
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -138,6 +138,8 @@ Public Class SetupTests
                     tables.cmdsave.PerformClick()
                     Assert.Equal("Acme Ltd", App.Rows("SELECT vename FROM vendors").Rows(0)(0))
                     Assert.Contains("1 rows saved", Messages)
+                    tables.cmbtables.SelectedItem = "pcinventory"
+                    Assert.False(grid.AllowUserToAddRows)
                 End Sub)
     End Sub
 End Class
