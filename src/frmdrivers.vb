@@ -22,10 +22,9 @@ Public Class frmdrivers
         Dim adc As OleDbDataAdapter
         Dim dsn As New DataSet
         Dim sqb As String = "SELECT DISTINCT (pcmanufacturer) FROM pcinventory"
-        ' VB names are case-insensitive, so dbconnect2 is the DbConnect2 field opened above.
-        adc = New OleDbDataAdapter(sqb, dbconnect2)
+        adc = New OleDbDataAdapter(sqb, DbConnect2)
         adc.Fill(dsn, "pcinventory")
-        Dbconnect2.Close()
+        DbConnect2.Close()
         ' Assigning DataSource changes the combo text, which raises datacombo1_TextChanged and in
         ' turn reloads datacombo2 and the grid, so pcbox must already be checked before this line.
         datacombo1.DisplayMember = "pcmanufacturer"
@@ -249,9 +248,9 @@ Public Class frmdrivers
         Dim adc As OleDbDataAdapter
         Dim dsn As New DataSet
         Dim sqb As String = "SELECT DISTINCT (permanu) FROM Perlist"
-        adc = New OleDbDataAdapter(sqb, dbconnect2)
+        adc = New OleDbDataAdapter(sqb, DbConnect2)
         adc.Fill(dsn, "Perlist")
-        Dbconnect2.Close()
+        DbConnect2.Close()
         datacombo1.DisplayMember = "permanu"
         datacombo1.DataSource = dsn.Tables("Perlist")
     End Sub
@@ -274,9 +273,9 @@ Public Class frmdrivers
         Dim adc As OleDbDataAdapter
         Dim dsn As New DataSet
         Dim sqb As String = "SELECT DISTINCT (pcmanufacturer) FROM pcinventory"
-        adc = New OleDbDataAdapter(sqb, dbconnect2)
+        adc = New OleDbDataAdapter(sqb, DbConnect2)
         adc.Fill(dsn, "pcinventory")
-        Dbconnect2.Close()
+        DbConnect2.Close()
         datacombo1.DisplayMember = "pcmanufacturer"
         datacombo1.DataSource = dsn.Tables("pcinventory")
     End Sub
