@@ -1,6 +1,6 @@
 Imports System.Data.OleDb
 Imports System.Windows.Forms
-Imports crystaldecisions.crystalreports.engine
+Imports CrystalDecisions.CrystalReports.Engine
 Public Class frmreportfilter
 
     Private Sub frmreportfilter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -1,6 +1,6 @@
 Imports System.Data.OleDb
-Imports system.windows.forms
-Imports crystaldecisions.crystalreports.engine
+Imports System.Windows.Forms
+Imports CrystalDecisions.CrystalReports.Engine
 Public Class frmreportlist
 
     Private Sub frmreportlist_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
