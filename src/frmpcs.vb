@@ -45,9 +45,9 @@ Public Class frmpcs
 
         Dim CMD As String
         CMD = "SELECT * FROM pcinventory"
-        Dim da1281 As New OleDbDataAdapter(CMD, DbConnect1)
+        Dim da As New OleDbDataAdapter(CMD, DbConnect1)
         Dim ds As New DataSet
-        da1281.Fill(ds, "pcinventory")
+        da.Fill(ds, "pcinventory")
         DbConnect1.Close()
 
         ' The grid and the binding source must point at the same table, or the navigator and bound
