@@ -11,25 +11,17 @@ Public Class frmpop1
 
     Private Sub cmdcopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcopy.Click
         ' Copy the file selected to the selected path
-        Dim intTemp As Integer
-        Dim strTemp, stremp, strPath, streFilename, strcopy, strDirectory As String
+        Dim strExtension, strName, strPath As String
         Dim strfilename = Label2.Text
-        strDirectory = Path.GetDirectoryName(strfilename)
-        strTemp = Path.GetExtension(strfilename)
-        intTemp = InStrRev(strfilename, "\")
-        stremp = Mid(strfilename, intTemp + 1)
-        intTemp = InStr(stremp, ".")
-        ' A name with no dot has no extension to cut off.
-        If intTemp > 0 Then stremp = Mid(stremp, 1, intTemp - 1)
-        stremp = Path.GetFileNameWithoutExtension(strfilename)
-        strcopy = Label2.Text
+        strExtension = Path.GetExtension(strfilename)
+        strName = Path.GetFileNameWithoutExtension(strfilename)
         ' The copy keeps the file name with its extension; e.g. C:\drv\net.inf copied to D:\bak
         ' gives D:\bak\net.inf.
-        strPath = Label4.Text & "\" & stremp & strTemp
+        strPath = Label4.Text & "\" & strName & strExtension
         ' True overwrites any file already at that path. A copy that fails, for example before a
         ' folder is chosen, says why.
         Try
-            System.IO.File.Copy(strcopy, strPath, True)
+            System.IO.File.Copy(strfilename, strPath, True)
             MsgBox("Backup Completed")
         Catch ex As Exception
             MsgBox(ex.Message)
