@@ -22,7 +22,7 @@ Public Class frmimporter
 
         ' GetFiles takes every file in the folder whatever its extension, and each one is parsed
         ' as one machine's comma-separated audit.
-        Dim folderToProcess As New System.IO.DirectoryInfo((txtcsv.Text + "\"))
+        Dim folderToProcess As New System.IO.DirectoryInfo(txtcsv.Text + "\")
         Dim arrFiles As System.IO.FileInfo() = folderToProcess.GetFiles()
         Dim _file As System.IO.FileInfo
 
