@@ -3,7 +3,6 @@ Partial Public Class technodataDataSet
     
     Partial Public Class settingsDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
