@@ -29,8 +29,7 @@ Public Class SetupTests
                     Dim backup As frmbackup = Forms.frmbackup
                     backup.cmdbackup.PerformClick()
                     Assert.Contains("Choose a folder to back up to first", Messages)
-                    Dim folder As String = Path.GetDirectoryName(AuditFolder())
-                    backup.lblfolder.Text = Path.Combine(folder, Guid.NewGuid().ToString())
+                    backup.lblfolder.Text = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
                     Directory.CreateDirectory(backup.lblfolder.Text)
                     backup.cmdbackup.PerformClick()
                     Assert.Equal(File.ReadAllBytes(App.Database), File.ReadAllBytes(Path.Combine(backup.lblfolder.Text, "technodata.mdb")))
